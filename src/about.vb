@@ -42,7 +42,7 @@ Public Class about
             lblErr.ForeColor = Color.Green
         Catch ex As Exception
 
-            lblErr.Text = smtp.ServicePoint.ToString
+            lblErr.Text = ex.Message
             lblErr.ForeColor = Color.Crimson
         End Try
 
