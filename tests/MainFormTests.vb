@@ -20,6 +20,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub StartLoadsIconAndHostImage()
         Using f = Shown()
+            Assert.Equal(GetType(Pingi.frmMain), GetType(Pingi.frmMain).Assembly.EntryPoint.DeclaringType)
             Assert.Equal("iCe.NET Pingi", f.Text)
             Assert.NotNull(f.Icon)
             Assert.Equal(1, f.ImageList1.Images.Count)
