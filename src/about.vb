@@ -44,6 +44,9 @@ Public Class about
 
             lblErr.Text = ex.Message
             lblErr.ForeColor = Color.Crimson
+        Finally
+            msg.Dispose()
+            smtp.Dispose()
         End Try
 
     End Sub

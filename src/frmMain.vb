@@ -14,6 +14,11 @@ Public Class frmMain
         Catch ex As Exception
             lblError.Visible = True
             lblError.Text = "Illegal Hostname"
+            ' The old IP no longer belongs to this host. Emptying txtIP also empties the host name
+            ' (txtIP_TextChanged), so the name that failed is put back.
+            Dim failedHost As String = txtHost.Text
+            txtIP.Text = ""
+            txtHost.Text = failedHost
             txtHost.Focus()
         End Try
         If lblError.Visible = True Then
@@ -47,12 +52,22 @@ Public Class frmMain
             ' TTLn is passed as the timeout argument of Send, not as a TTL. Any reply slower than
             ' 120 ms comes back as a non-success status.
             Dim TTLn As Integer = 120
-            pingReply = pingHost.Send(txtIP.Text, TTLn, pingBuffer, pingOptions)
+            Try
+                pingReply = pingHost.Send(txtIP.Text, TTLn, pingBuffer, pingOptions)
+            Catch ex As Exception
+                lblProg.Visible = False
+                lblError.Visible = True
+                lblError.Text = ex.Message
+                Exit Sub
+            Finally
+                pingHost.Dispose()
+            End Try
             If pingReply.Status = Net.NetworkInformation.IPStatus.Success Then
                 txtIPr.Text = pingReply.Address.ToString()
                 txtTime.Text = pingReply.RoundtripTime
                 txtByte.Text = pingReply.Buffer.Length
-                txtTTL.Text = pingReply.Options.Ttl
+                ' An IPv6 reply has no Options, so its TTL stays empty.
+                txtTTL.Text = If(pingReply.Options Is Nothing, "", pingReply.Options.Ttl.ToString)
                 lblProg.Visible = True
                 lblProg.Text = "One ping successful sent"
             Else
@@ -78,12 +93,23 @@ Public Class frmMain
         pingBuffer = System.Text.Encoding.ASCII.GetBytes(pingString)
         Dim TTLn As Integer = 120
         ' Send blocks the UI thread for up to 120 ms on every tick.
-        pingReply = pingHost.Send(txtIP.Text, TTLn, pingBuffer, pingOptions)
+        Try
+            pingReply = pingHost.Send(txtIP.Text, TTLn, pingBuffer, pingOptions)
+        Catch ex As Exception
+            ' A failed send ends automatic pinging, as a failed reply does.
+            Timer1.Enabled = False
+            lblProg.Visible = False
+            lblError.Visible = True
+            lblError.Text = ex.Message
+            Exit Sub
+        Finally
+            pingHost.Dispose()
+        End Try
         If pingReply.Status = Net.NetworkInformation.IPStatus.Success Then
             txtIPr.Text = pingReply.Address.ToString()
             txtTime.Text = pingReply.RoundtripTime
             txtByte.Text = pingReply.Buffer.Length
-            txtTTL.Text = pingReply.Options.Ttl
+            txtTTL.Text = If(pingReply.Options Is Nothing, "", pingReply.Options.Ttl.ToString)
         Else
             ' One failed reply ends automatic pinging. Pressing Ping with the box still checked
             ' starts the timer again.

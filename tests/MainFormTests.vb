@@ -39,6 +39,11 @@ Public Class MainFormTests
             f.btnIP.PerformClick()
             Assert.Equal("127.0.0.1", f.txtIP.Text)
             Assert.False(f.lblError.Visible)
+            f.txtHost.Text = "no such host"
+            f.btnIP.PerformClick()
+            Assert.True(f.lblError.Visible)
+            Assert.Equal("", f.txtIP.Text)
+            Assert.Equal("no such host", f.txtHost.Text)
         End Using
     End Sub
 
@@ -54,6 +59,10 @@ Public Class MainFormTests
             Assert.True(CInt(f.txtTTL.Text) > 0)
             Assert.Equal("One ping successful sent", f.lblProg.Text)
             Assert.False(f.lblError.Visible)
+            f.txtIP.Text = "no such host"
+            f.btnPing.PerformClick()
+            Assert.True(f.lblError.Visible)
+            Assert.False(f.lblProg.Visible)
         End Using
     End Sub
 
@@ -75,6 +84,11 @@ Public Class MainFormTests
             f.chkUpd.Checked = False
             Assert.False(f.Timer1.Enabled)
             Assert.True(f.txtIP.Enabled)
+            f.txtIP.Text = "no such host"
+            f.chkUpd.Checked = True
+            Pump(2.5, Function() f.lblError.Visible)
+            Assert.False(f.Timer1.Enabled)
+            Assert.False(f.lblProg.Visible)
         End Using
     End Sub
 
