@@ -49,11 +49,10 @@ Public Class frmMain
             pingString = "aaaaaaaaaaaaaaaaaaaaaaaaaaaaaaaa"
             ' 32 ASCII characters give a 32-byte buffer, so txtByte normally shows 32.
             pingBuffer = System.Text.Encoding.ASCII.GetBytes(pingString)
-            ' TTLn is passed as the timeout argument of Send, not as a TTL. Any reply slower than
-            ' 120 ms comes back as a non-success status.
-            Dim TTLn As Integer = 120
+            ' Any reply slower than the 120 ms timeout comes back as a non-success status.
+            Dim pingTimeout As Integer = 120
             Try
-                pingReply = pingHost.Send(txtIP.Text, TTLn, pingBuffer, pingOptions)
+                pingReply = pingHost.Send(txtIP.Text, pingTimeout, pingBuffer, pingOptions)
             Catch ex As Exception
                 lblProg.Visible = False
                 lblError.Visible = True
@@ -91,10 +90,10 @@ Public Class frmMain
         pingOptions.DontFragment = True
         pingString = "aaaaaaaaaaaaaaaaaaaaaaaaaaaaaaaa"
         pingBuffer = System.Text.Encoding.ASCII.GetBytes(pingString)
-        Dim TTLn As Integer = 120
+        Dim pingTimeout As Integer = 120
         ' Send blocks the UI thread for up to 120 ms on every tick.
         Try
-            pingReply = pingHost.Send(txtIP.Text, TTLn, pingBuffer, pingOptions)
+            pingReply = pingHost.Send(txtIP.Text, pingTimeout, pingBuffer, pingOptions)
         Catch ex As Exception
             ' A failed send ends automatic pinging, as a failed reply does.
             Timer1.Enabled = False
